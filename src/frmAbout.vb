@@ -19,8 +19,8 @@ Public Class frmAbout
 
     '//Get Publishing Info:
     Dim myMainForm As New frmMain
-    myAppVersion = myMainForm.AppVersion()
-    myAppDate = myMainForm.AppDate()
+    myAppVersion = myMainForm.AppVersion
+    myAppDate = myMainForm.AppDate
 
     '//Set Layout
     Me.SetBounds( _
