@@ -106,6 +106,37 @@ Partial Public Class frmMain
         strSearch.SetBounds(0, 0, 0, 0)
     End Sub
 
+    Private Sub myLink_mainWindow()
+        AppUserName = settUsername.Text
+        AppPassword = settPassword.Text
+        txt_logged.Text = AppUserName
+        Me.SetBounds(Screen.GetBounds(Me).Width - 296, Screen.GetBounds(Me).Height - 476, 296, 446)
+        Me.Opacity = 0.1 + (CDbl(settOpacity.Text) / 100) - 0.1
+        If settFeaturedBookmark.Checked = True Then
+            myBookmarks_featured()
+        ElseIf settSuggestedBookmarks.Checked = True Then
+            myBookmarks_suggested()
+        ElseIf settMyBookmarks.Checked = True Then
+            myBookmarks_folders()
+        ElseIf settLockedBookmarks.Checked = True Then
+            myBookmarks_locked()
+        ElseIf settBookmarkHistory.Checked = True Then
+            myBookmarks_mostVisited()
+        ElseIf settWelvotroToday.Checked = True Then
+            myBookmarks_start()
+        ElseIf settMyRelations.Checked = True Then
+            myBookmarks_relations()
+        ElseIf settMyContacts.Checked = True Then
+            myBookmarks_contacts()
+        ElseIf settMyCalendar.Checked = True Then
+            myBookmarks_calendar()
+        ElseIf settMyMailbox.Checked = True Then
+            myBookmarks_mailbox()
+        ElseIf settSharedLinks.Checked = True Then
+            myBookmarks_sharedLinks()
+        End If
+    End Sub
+
     Private Sub myLink_closeMain()
         myCheck = 0
         Me.Hide()
