@@ -22,6 +22,7 @@ Partial Public Class frmMain
     Public Sub New()
         MyBase.New()
         InitializeComponent()
+        doc = myLink_wb.GetOcx()
     End Sub
 
     Public Sub myBookmarks_import()
@@ -150,7 +151,7 @@ Partial Public Class frmMain
         itm_building.Show()
     End Sub
 
-    Private Sub doc_TitleChange(ByVal Text As String)
+    Private Sub doc_TitleChange(ByVal Text As String) Handles doc.TitleChange
         If (Text = "offline" Or Text = "noaccess") And myCheck = 0 Then
             myLink_openLogin()
             myCheck = 1

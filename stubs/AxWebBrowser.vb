@@ -44,6 +44,15 @@ Namespace AxSHDocVw
 
         Public Property OcxState As AxHost.State
 
+        Private ReadOnly Ocx As New BrowserEvents
+
+        ''' <summary>
+        ''' The object that raises SHDocVw's events for this browser.
+        ''' </summary>
+        Public Function GetOcx() As Object
+            Return Ocx
+        End Function
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
@@ -70,6 +79,7 @@ Namespace AxSHDocVw
             Catch ex As Exception
             End Try
             RaiseEvent TitleChange(Me, New DWebBrowserEvents2_TitleChangeEvent(title))
+            Ocx.RaiseTitleChange(title)
             RaiseEvent DocumentComplete(Me, New DWebBrowserEvents2_DocumentCompleteEvent(URL))
         End Sub
 
@@ -78,6 +88,16 @@ Namespace AxSHDocVw
             e.Graphics.DrawString(Text, Font, Brushes.Black, ClientRectangle)
         End Sub
 
+    End Class
+
+    Friend Class BrowserEvents
+        Implements SHDocVw.DWebBrowserEvents_Event
+
+        Public Event TitleChange(ByVal Text As String) Implements SHDocVw.DWebBrowserEvents_Event.TitleChange
+
+        Friend Sub RaiseTitleChange(ByVal Text As String)
+            RaiseEvent TitleChange(Text)
+        End Sub
     End Class
 
 End Namespace
