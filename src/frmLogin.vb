@@ -23,7 +23,8 @@ Public Class frmLogin
     ''' Cancelling the close only hides the form, so it is kept and can be shown again instead of
     ''' being disposed.
     ''' </summary>
-    Private Sub frmSettings_closed(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+    Private Sub frmSettings_closed(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
+        If e.CloseReason = CloseReason.ApplicationExitCall Then Exit Sub
         Me.Hide()
         e.Cancel = True
     End Sub

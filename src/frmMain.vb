@@ -202,7 +202,8 @@ Partial Public Class frmMain
         myFrm.Show()
     End Sub
 
-    Private Sub frmSettings_closed(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+    Private Sub frmSettings_closed(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
+        If e.CloseReason = CloseReason.ApplicationExitCall Then Exit Sub
         Me.Hide()
         myLink_wb.Navigate("about:blank")
         e.Cancel = True
@@ -251,6 +252,7 @@ Partial Public Class frmMain
             settUsername.Text = "username"
             Call SaveSettings(Me, "user.conf")
         End If
+        NotifyIcon1.Dispose()
         Application.Exit()
     End Sub
 
@@ -290,6 +292,7 @@ Partial Public Class frmMain
                 Call SaveSettings(Me, "user.conf")
             End If
             MessageBox.Show(".myLink " + AppVersion + " settings saved, shutting down")
+            NotifyIcon1.Dispose()
             Application.Exit()
 
         End If

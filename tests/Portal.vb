@@ -19,6 +19,8 @@ Public MustInherit Class Portal
     <TearDown>
     Public Sub CloseForms()
         For Each frm As Form In New ArrayList(Application.OpenForms)
+            ' Under Mono the tray icon is not in the form's components, so it goes on its own.
+            If TypeOf frm Is frmMain Then CType(frm, frmMain).NotifyIcon1.Dispose()
             frm.Dispose()
         Next
         Environment.CurrentDirectory = Path.GetTempPath()

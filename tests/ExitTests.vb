@@ -1,0 +1,26 @@
+<TestFixture>
+Public Class ExitTests
+    Inherits Portal
+
+    <TestCase("0", "username", "1")>
+    <TestCase("1", "alice", "secret")>
+    Public Sub TrayExitSavesTheUserUnlessRememberedAndEnds(ByVal Remember As String, ByVal User As String, ByVal Password As String)
+        WriteConf("myLink.conf", "settStartBookmarks", "1", "settFeaturedBookmark", "1")
+        WriteConf("user.conf", "settUsername", "alice", "settPassword", "secret", "settRememberPassword", Remember)
+        Dim frm As New frmMain
+        Dim ended As Boolean = True
+        Dim clock As New Timer With {.Interval = 500}
+        AddHandler clock.Tick, Sub()
+                                   clock.Interval = 10000
+                                   If frm.Visible Then frm.exitLink.PerformClick() Else ended = False : frm.Dispose()
+                               End Sub
+        clock.Start()
+        Application.Run(frm)
+        clock.Dispose()
+        Assert.IsTrue(ended And frm.IsDisposed, "the program did not end")
+        Dim conf As String() = ReadConf("user.conf")
+        Assert.AreEqual(User, conf(Array.IndexOf(conf, "settUsername") + 1))
+        Assert.AreEqual(Password, conf(Array.IndexOf(conf, "settPassword") + 1))
+    End Sub
+
+End Class
