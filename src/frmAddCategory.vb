@@ -20,6 +20,7 @@ Public Class frmAddCategory
 
     '//Load Settings
     LoadSettings(Me, "user.conf")
+    LoadSettings(Me, "myLink.conf")
     Me.Opacity = 0.1 + (CDbl(settOpacity.Text) / 100) - 0.1
 
     '//Set Layout

@@ -19,6 +19,7 @@ Public Class frmAdditem
 
     '//Load Settings
     LoadSettings(Me, "user.conf")
+    LoadSettings(Me, "myLink.conf")
     Me.Opacity = 0.1 + (CDbl(settOpacity.Text) / 100) - 0.1
 
     '//Set Layout
