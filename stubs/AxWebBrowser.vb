@@ -69,6 +69,7 @@ Namespace AxSHDocVw
         End Sub
 
         Private Sub LoadDocument(ByVal state As Object)
+            If IsDisposed Then Exit Sub
             Dim URL As String = CStr(state)
             Dim title As String = URL
             Try

@@ -60,6 +60,11 @@ Public MustInherit Class Portal
         Return frm
     End Function
 
+    ''' <summary>Raises an event that has no public trigger, as a person's click or scroll does.</summary>
+    Protected Sub Raise(ByVal Target As Object, ByVal Method As String, ByVal e As EventArgs)
+        Target.GetType().GetMethod(Method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, {e})
+    End Sub
+
     Protected Function OpenForms(Of T As Form)() As List(Of T)
         Return Application.OpenForms.OfType(Of T)().ToList()
     End Function
