@@ -44,6 +44,10 @@ Namespace AxSHDocVw
 
         Public Property OcxState As AxHost.State
 
+        Public Sub New()
+            BackColor = Color.White
+        End Sub
+
         Private ReadOnly Ocx As New BrowserEvents
 
         ''' <summary>
