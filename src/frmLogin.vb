@@ -20,8 +20,8 @@ Public Class frmLogin
     End Sub
 
     ''' <summary>
-    ''' Cancelling the close only hides the form, so it is kept and can be shown again instead of
-    ''' being disposed.
+    ''' Cancelling a person's close only hides the form, so it is kept and can be shown again instead
+    ''' of being disposed; the program's exit closes it.
     ''' </summary>
     Private Sub frmSettings_closed(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
         If e.CloseReason = CloseReason.ApplicationExitCall Then Exit Sub
