@@ -108,6 +108,8 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub myLink_mainWindow()
+        LoadSettings(Me, "user.conf")
+        LoadSettings(Me, "myLink.conf")
         AppUserName = settUsername.Text
         AppPassword = settPassword.Text
         txt_logged.Text = AppUserName

@@ -21,6 +21,11 @@ Public Class ExitTests
         Dim conf As String() = ReadConf("user.conf")
         Assert.AreEqual(User, conf(Array.IndexOf(conf, "settUsername") + 1))
         Assert.AreEqual(Password, conf(Array.IndexOf(conf, "settPassword") + 1))
+        ' Preferences saved in that session open the next start, though the exit saved the old ones.
+        WriteConf("myLink.conf", "settStartBookmarks", "1", "settMyMailbox", "1", "settOpacity", "85")
+        Dim main As frmMain = StartMain()
+        Assert.AreEqual(Page("mylink_mailbox.asp", User, Password), main.myLink_wb.Text)
+        Assert.AreEqual(0.85, main.Opacity, 0.01)
     End Sub
 
 End Class

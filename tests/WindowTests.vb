@@ -97,6 +97,13 @@ Public Class WindowTests
         Assert.IsTrue(main.Visible)
         Assert.AreEqual(Page("mylink_featured.asp", "bob", "pw"), main.myLink_wb.Text)
         Assert.IsFalse(main.NotifyIcon1.Visible)
+        ' The tray belongs to the first window, which opens as the signed-in user.
+        main.Close()
+        Raise(frm.NotifyIcon1, "OnDoubleClick", EventArgs.Empty)
+        Assert.AreEqual(Page("mylink_featured.asp", "bob", "pw"), frm.myLink_wb.Text)
+        frm.Close()
+        frm.con_openbookmarks.PerformClick()
+        Assert.AreEqual(Page("mylink_featured.asp", "bob", "pw"), frm.myLink_wb.Text)
     End Sub
 
 End Class
