@@ -17,19 +17,9 @@ End Namespace
 Namespace AxSHDocVw
 
     Public Class DWebBrowserEvents2_DocumentCompleteEvent
-        Public uRL As Object
-
-        Public Sub New(ByVal uRL As Object)
-            Me.uRL = uRL
-        End Sub
     End Class
 
     Public Class DWebBrowserEvents2_TitleChangeEvent
-        Public text As String
-
-        Public Sub New(ByVal text As String)
-            Me.text = text
-        End Sub
     End Class
 
     ''' <summary>
@@ -83,9 +73,9 @@ Namespace AxSHDocVw
                 End Using
             Catch ex As Exception
             End Try
-            RaiseEvent TitleChange(Me, New DWebBrowserEvents2_TitleChangeEvent(title))
+            RaiseEvent TitleChange(Me, New DWebBrowserEvents2_TitleChangeEvent)
             Ocx.RaiseTitleChange(title)
-            RaiseEvent DocumentComplete(Me, New DWebBrowserEvents2_DocumentCompleteEvent(URL))
+            RaiseEvent DocumentComplete(Me, New DWebBrowserEvents2_DocumentCompleteEvent)
         End Sub
 
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
