@@ -4,7 +4,7 @@ Public Class WindowTests
 
     Private Function StartWith(ByVal Opacity As String) As frmMain
         WriteConf("myLink.conf", "settStartBookmarks", "1", "settFeaturedBookmark", "1", "settOpacity", Opacity)
-        WriteConf("user.conf", "settUsername", "alice", "settPassword", "secret", "settRememberPassword", "0")
+        WriteConf("user.conf", "settUsername", "alice", "settPassword", "se&cret", "settRememberPassword", "0")
         Return StartMain()
     End Function
 
@@ -24,7 +24,7 @@ Public Class WindowTests
     Public Sub AddABookmarkOpensAtTheLowerRightWithTheSavedOpacity()
         Dim frm As frmMain = StartWith("80")
         For Each add As frmAdditem In Choose(Of frmAdditem)(frm, frm.btn_addlink, frm.addLink)
-            Assert.AreEqual(AppURL & "mylink_addlink.asp?u=alice&p=secret", add.myLink_wb.Text)
+            Assert.AreEqual(AppURL & "mylink_addlink.asp?u=alice&p=se%26cret", add.myLink_wb.Text)
             Assert.AreEqual(Screen.GetBounds(add).Width, add.Right)
             Assert.AreEqual(0.8, add.Opacity, 0.01)
         Next
@@ -34,7 +34,7 @@ Public Class WindowTests
     Public Sub AddACategoryOpensTheCategoryPageWithTheSavedOpacity()
         Dim frm As frmMain = StartWith("80")
         For Each add As frmAddCategory In Choose(Of frmAddCategory)(frm, frm.btn_addcategory, frm.MenuItem7)
-            Assert.AreEqual(AppURL & "mylink_addcategory.asp?u=alice&p=secret", add.myLink_wb.Text)
+            Assert.AreEqual(AppURL & "mylink_addcategory.asp?u=alice&p=se%26cret", add.myLink_wb.Text)
             Assert.AreEqual(0.8, add.Opacity, 0.01)
         Next
     End Sub
@@ -84,26 +84,26 @@ Public Class WindowTests
         Dim frm As frmMain = StartWith("100")
         Dim login As frmLogin = Choose(Of frmLogin)(frm, frm.btn_signin)(0)
         Assert.AreEqual("alice", login.settUsername.Text)
-        Assert.AreEqual("secret", login.settPassword.Text)
+        Assert.AreEqual("se&cret", login.settPassword.Text)
         login.settUsername.Text = "bob"
-        login.settPassword.Text = "pw"
+        login.settPassword.Text = "p&w"
         login.settRememberPassword.Checked = True
         Raise(login.img_signin, "OnClick", EventArgs.Empty)
         Dim conf As String() = ReadConf("user.conf")
         Assert.AreEqual("bob", conf(Array.IndexOf(conf, "settUsername") + 1))
-        Assert.AreEqual("pw", conf(Array.IndexOf(conf, "settPassword") + 1))
+        Assert.AreEqual("p&w", conf(Array.IndexOf(conf, "settPassword") + 1))
         Assert.AreEqual("1", conf(Array.IndexOf(conf, "settRememberPassword") + 1))
         Dim main As frmMain = OpenForms(Of frmMain)().Single(Function(f) f IsNot frm)
         Assert.IsTrue(main.Visible)
-        Assert.AreEqual(Page("mylink_featured.asp", "bob", "pw"), main.myLink_wb.Text)
+        Assert.AreEqual(Page("mylink_featured.asp", "bob", "p%26w"), main.myLink_wb.Text)
         Assert.IsFalse(main.NotifyIcon1.Visible)
         ' The tray belongs to the first window, which opens as the signed-in user.
         main.Close()
         Raise(frm.NotifyIcon1, "OnDoubleClick", EventArgs.Empty)
-        Assert.AreEqual(Page("mylink_featured.asp", "bob", "pw"), frm.myLink_wb.Text)
+        Assert.AreEqual(Page("mylink_featured.asp", "bob", "p%26w"), frm.myLink_wb.Text)
         frm.Close()
         frm.con_openbookmarks.PerformClick()
-        Assert.AreEqual(Page("mylink_featured.asp", "bob", "pw"), frm.myLink_wb.Text)
+        Assert.AreEqual(Page("mylink_featured.asp", "bob", "p%26w"), frm.myLink_wb.Text)
     End Sub
 
 End Class
