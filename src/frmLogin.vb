@@ -21,10 +21,10 @@ Public Class frmLogin
 
     ''' <summary>
     ''' Cancelling a person's close only hides the form, so it is kept and can be shown again instead
-    ''' of being disposed; the program's exit closes it.
+    ''' of being disposed; the program's exit or the end of the Windows session closes it.
     ''' </summary>
     Private Sub frmSettings_closed(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
-        If e.CloseReason = CloseReason.ApplicationExitCall Then Exit Sub
+        If e.CloseReason = CloseReason.ApplicationExitCall Or e.CloseReason = CloseReason.WindowsShutDown Then Exit Sub
         Me.Hide()
         e.Cancel = True
     End Sub

@@ -205,7 +205,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub frmSettings_closed(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
-        If e.CloseReason = CloseReason.ApplicationExitCall Then Exit Sub
+        If e.CloseReason = CloseReason.ApplicationExitCall Or e.CloseReason = CloseReason.WindowsShutDown Then Exit Sub
         Me.Hide()
         myLink_wb.Navigate("about:blank")
         e.Cancel = True
