@@ -21,6 +21,7 @@ Public Class frmAbout
     Dim myMainForm As New frmMain
     myAppVersion = myMainForm.AppVersion
     myAppDate = myMainForm.AppDate
+    myMainForm.Dispose()
 
     '//Set Layout
     Me.SetBounds( _

@@ -17,6 +17,7 @@ Public Class frmAddCategory
     Dim myMainForm As New frmMain
     myAppURL = myMainForm.AppURL
     myAppVersion = myMainForm.AppVersion
+    myMainForm.Dispose()
 
     '//Load Settings
     LoadSettings(Me, "user.conf")

@@ -16,6 +16,7 @@ Public Class frmAdditem
     Dim myMainForm As New frmMain
     myAppURL = myMainForm.AppURL
     myAppVersion = myMainForm.AppVersion
+    myMainForm.Dispose()
 
     '//Load Settings
     LoadSettings(Me, "user.conf")
