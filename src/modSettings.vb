@@ -240,6 +240,8 @@ Module modSettings 'Modulname steht jetzt vorne (bei VB üblich)
 
                 End Select
             Catch ex As Exception
+                FClose(FileNo)
+                Throw New Exception(ex.Message)
             End Try
 
             ' Recursion runs for every control, so controls nested in panels or group boxes are
