@@ -11,7 +11,7 @@ Public Class frmAddCategory
     InitializeComponent()
   End Sub
 
-  Private Sub frmAdditem_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+  Private Sub frmAddCategory_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     '//Get Our Settings:
     Dim myMainForm As New frmMain

@@ -12,7 +12,7 @@ Public Class frmLogin
 
     End Sub
 
-    Private Sub frmAdditem_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmLogin_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Uses full screen bounds, not the working area. On 1920x1080 the form spans x 1624-1920
         ' and y 830-1050, leaving 30 pixels below.
         Me.SetBounds(Screen.GetBounds(Me).Width - 296, Screen.GetBounds(Me).Height - 250, 296, 220)
@@ -23,7 +23,7 @@ Public Class frmLogin
     ''' Cancelling a person's close only hides the form, so it is kept and can be shown again instead
     ''' of being disposed; the program's exit or the end of the Windows session closes it.
     ''' </summary>
-    Private Sub frmSettings_closed(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub frmLogin_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
         If e.CloseReason = CloseReason.ApplicationExitCall Or e.CloseReason = CloseReason.WindowsShutDown Then Exit Sub
         Me.Hide()
         e.Cancel = True

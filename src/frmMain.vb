@@ -145,11 +145,11 @@ Partial Public Class frmMain
         Me.Hide()
     End Sub
 
-    Private Sub AxWebBrowser1_DocumentComplete(ByVal sender As Object, ByVal e As AxSHDocVw.DWebBrowserEvents2_DocumentCompleteEvent) Handles myLink_wb.DocumentComplete
+    Private Sub myLink_wb_DocumentComplete(ByVal sender As Object, ByVal e As AxSHDocVw.DWebBrowserEvents2_DocumentCompleteEvent) Handles myLink_wb.DocumentComplete
         itm_building.Hide()
     End Sub
 
-    Private Sub AxWebBrowser1_DocumentLoading(ByVal sender As Object, ByVal e As AxSHDocVw.DWebBrowserEvents2_TitleChangeEvent) Handles myLink_wb.TitleChange
+    Private Sub myLink_wb_TitleChange(ByVal sender As Object, ByVal e As AxSHDocVw.DWebBrowserEvents2_TitleChangeEvent) Handles myLink_wb.TitleChange
         itm_building.Show()
     End Sub
 
@@ -204,7 +204,7 @@ Partial Public Class frmMain
         myFrm.Show()
     End Sub
 
-    Private Sub frmSettings_closed(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
         If e.CloseReason = CloseReason.ApplicationExitCall Or e.CloseReason = CloseReason.WindowsShutDown Then Exit Sub
         Me.Hide()
         myLink_wb.Navigate("about:blank")
@@ -215,7 +215,7 @@ Partial Public Class frmMain
 
     ' The form will be loaded first with the settings in the sub below.
     ' We can also put other startup code here. 
-    Private Sub frmSettings_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '  Call sub to apply all the settings.
         Call LoadSettings(Me, "myLink.conf")
         Call LoadSettings(Me, "user.conf")
@@ -262,7 +262,7 @@ Partial Public Class frmMain
         myLink_addLink()
     End Sub
 
-    Private Sub checkUpdates_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles con_checkupdates.Click
+    Private Sub con_checkupdates_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles con_checkupdates.Click
         myLink_openUpdateSoft()
     End Sub
 
@@ -270,7 +270,7 @@ Partial Public Class frmMain
         myLink_addCategory()
     End Sub
 
-    Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles con_openbookmarks.Click
+    Private Sub con_openbookmarks_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles con_openbookmarks.Click
         Me.Show()
         myLink_mainWindow()
     End Sub
