@@ -40,7 +40,7 @@ Public Class frmLogin
         ' open main form ..
         Me.Hide()
         Dim frmMenu As New frmMain
-        frmMenu.myIconCheck = CStr(1)
+        frmMenu.myIconShown = 1
         frmMenu.Show()
     End Sub
 

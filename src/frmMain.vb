@@ -13,8 +13,8 @@ Partial Public Class frmMain
     Public AppPassword As String
     Public MyAppAddress As String
     Public AppDate As String = "24 January 2006"
-    Public myCheck As String = "0"
-    Public myIconCheck As String
+    Public myLoginShown As Integer = 0
+    Public myIconShown As Integer
     Private Shared WM_QUERYENDSESSION As Integer = &H11
 
     Private WithEvents doc As SHDocVw.DWebBrowserEvents_Event
@@ -141,7 +141,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub myLink_closeMain()
-        myCheck = 0
+        myLoginShown = 0
         Me.Hide()
     End Sub
 
@@ -154,11 +154,11 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub doc_TitleChange(ByVal Text As String) Handles doc.TitleChange
-        If (Text = "offline" Or Text = "noaccess") And myCheck = 0 Then
+        If (Text = "offline" Or Text = "noaccess") And myLoginShown = 0 Then
             myLink_openLogin()
-            myCheck = 1
+            myLoginShown = 1
         Else
-            myCheck = 0
+            myLoginShown = 0
         End If
     End Sub
 
@@ -209,7 +209,7 @@ Partial Public Class frmMain
         Me.Hide()
         myLink_wb.Navigate("about:blank")
         e.Cancel = True
-        myCheck = 0
+        myLoginShown = 0
     End Sub
 
 
@@ -219,12 +219,12 @@ Partial Public Class frmMain
         '  Call sub to apply all the settings.
         Call LoadSettings(Me, "myLink.conf")
         Call LoadSettings(Me, "user.conf")
-        If myIconCheck = 0 Then
+        If myIconShown = 0 Then
             ' Make me  visible first like this, since the icon is not visible in windows design (??)
             NotifyIcon1.Visible = True
             ' set our custom tooltip (so its not default, or name of assembly)
             NotifyIcon1.Text = AppName + " " + AppVersion
-            myIconCheck = 1
+            myIconShown = 1
         End If
         myLink_mainWindow()
     End Sub
