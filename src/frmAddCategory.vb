@@ -31,6 +31,6 @@ Public Class frmAddCategory
       296, _
       220)
 
-    Me.myLink_wb.Navigate(myAppURL & "mylink_addcategory.asp?u=" & System.Net.WebUtility.UrlEncode(settUsername.Text) & "&p=" & System.Net.WebUtility.UrlEncode(settPassword.Text) & "")
+    Me.myLink_wb.Navigate(myAppURL & "mylink_addcategory.asp?u=" & System.Net.WebUtility.UrlEncode(settUsername.Text) & "&p=" & System.Net.WebUtility.UrlEncode(settPassword.Text))
   End Sub
 End Class

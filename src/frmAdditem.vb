@@ -30,7 +30,7 @@ Public Class frmAdditem
       296, _
       220)
 
-    Me.myLink_wb.Navigate(myAppURL & "mylink_addlink.asp?u=" & System.Net.WebUtility.UrlEncode(settUsername.Text) & "&p=" & System.Net.WebUtility.UrlEncode(settPassword.Text) & "")
+    Me.myLink_wb.Navigate(myAppURL & "mylink_addlink.asp?u=" & System.Net.WebUtility.UrlEncode(settUsername.Text) & "&p=" & System.Net.WebUtility.UrlEncode(settPassword.Text))
   End Sub
 
 End Class

@@ -27,79 +27,79 @@ Partial Public Class frmMain
 
     Public Sub myBookmarks_import()
         txt_change.Text = "import IE favorites"
-        myLink_wb.Navigate(AppURL + "mylink_import.asp?v=" + AppVersion + "&u=" + System.Net.WebUtility.UrlEncode(AppUserName) + "&p=" + System.Net.WebUtility.UrlEncode(AppPassword) + "")
+        myLink_wb.Navigate(AppURL + "mylink_import.asp?v=" + AppVersion + "&u=" + System.Net.WebUtility.UrlEncode(AppUserName) + "&p=" + System.Net.WebUtility.UrlEncode(AppPassword))
         itm_building.Show()
     End Sub
 
     Public Sub myBookmarks_start()
         txt_change.Text = "welvotro Today"
-        myLink_wb.Navigate(AppURL + "mylink_start.asp?v=" + AppVersion + "&u=" + System.Net.WebUtility.UrlEncode(AppUserName) + "&p=" + System.Net.WebUtility.UrlEncode(AppPassword) + "")
+        myLink_wb.Navigate(AppURL + "mylink_start.asp?v=" + AppVersion + "&u=" + System.Net.WebUtility.UrlEncode(AppUserName) + "&p=" + System.Net.WebUtility.UrlEncode(AppPassword))
         itm_building.Show()
     End Sub
 
     Public Sub myBookmarks_relations()
         txt_change.Text = "My Relations"
-        myLink_wb.Navigate(AppURL + "mylink_relations.asp?v=" + AppVersion + "&u=" + System.Net.WebUtility.UrlEncode(AppUserName) + "&p=" + System.Net.WebUtility.UrlEncode(AppPassword) + "")
+        myLink_wb.Navigate(AppURL + "mylink_relations.asp?v=" + AppVersion + "&u=" + System.Net.WebUtility.UrlEncode(AppUserName) + "&p=" + System.Net.WebUtility.UrlEncode(AppPassword))
         itm_building.Show()
     End Sub
 
     Public Sub myBookmarks_mailbox()
         txt_change.Text = "My Mailbox"
-        myLink_wb.Navigate(AppURL + "mylink_mailbox.asp?v=" + AppVersion + "&u=" + System.Net.WebUtility.UrlEncode(AppUserName) + "&p=" + System.Net.WebUtility.UrlEncode(AppPassword) + "")
+        myLink_wb.Navigate(AppURL + "mylink_mailbox.asp?v=" + AppVersion + "&u=" + System.Net.WebUtility.UrlEncode(AppUserName) + "&p=" + System.Net.WebUtility.UrlEncode(AppPassword))
         itm_building.Show()
     End Sub
 
     Public Sub myBookmarks_calendar()
         txt_change.Text = "My Calendar"
-        myLink_wb.Navigate(AppURL + "mylink_calendar.asp?v=" + AppVersion + "&u=" + System.Net.WebUtility.UrlEncode(AppUserName) + "&p=" + System.Net.WebUtility.UrlEncode(AppPassword) + "")
+        myLink_wb.Navigate(AppURL + "mylink_calendar.asp?v=" + AppVersion + "&u=" + System.Net.WebUtility.UrlEncode(AppUserName) + "&p=" + System.Net.WebUtility.UrlEncode(AppPassword))
         itm_building.Show()
     End Sub
 
     Public Sub myBookmarks_sharedLinks()
         txt_change.Text = "Shared Links"
-        myLink_wb.Navigate(AppURL + "mylink_sharedlinks.asp?v=" + AppVersion + "&u=" + System.Net.WebUtility.UrlEncode(AppUserName) + "&p=" + System.Net.WebUtility.UrlEncode(AppPassword) + "")
+        myLink_wb.Navigate(AppURL + "mylink_sharedlinks.asp?v=" + AppVersion + "&u=" + System.Net.WebUtility.UrlEncode(AppUserName) + "&p=" + System.Net.WebUtility.UrlEncode(AppPassword))
         itm_building.Show()
     End Sub
 
     Public Sub myBookmarks_contacts()
         txt_change.Text = "My Contacts"
-        myLink_wb.Navigate(AppURL + "mylink_contacts.asp?v=" + AppVersion + "&u=" + System.Net.WebUtility.UrlEncode(AppUserName) + "&p=" + System.Net.WebUtility.UrlEncode(AppPassword) + "")
+        myLink_wb.Navigate(AppURL + "mylink_contacts.asp?v=" + AppVersion + "&u=" + System.Net.WebUtility.UrlEncode(AppUserName) + "&p=" + System.Net.WebUtility.UrlEncode(AppPassword))
         itm_building.Show()
     End Sub
 
     Public Sub myBookmarks_mostVisited()
         txt_change.Text = "Bookmark History"
-        myLink_wb.Navigate(AppURL + "mylink_mostused.asp?v=" + AppVersion + "&u=" + System.Net.WebUtility.UrlEncode(AppUserName) + "&p=" + System.Net.WebUtility.UrlEncode(AppPassword) + "")
+        myLink_wb.Navigate(AppURL + "mylink_mostused.asp?v=" + AppVersion + "&u=" + System.Net.WebUtility.UrlEncode(AppUserName) + "&p=" + System.Net.WebUtility.UrlEncode(AppPassword))
         itm_building.Show()
     End Sub
 
     Public Sub myBookmarks_featured()
         txt_change.Text = "Featured Bookmarks"
-        myLink_wb.Navigate(AppURL + "mylink_featured.asp?v=" + AppVersion + "&u=" + System.Net.WebUtility.UrlEncode(AppUserName) + "&p=" + System.Net.WebUtility.UrlEncode(AppPassword) + "")
+        myLink_wb.Navigate(AppURL + "mylink_featured.asp?v=" + AppVersion + "&u=" + System.Net.WebUtility.UrlEncode(AppUserName) + "&p=" + System.Net.WebUtility.UrlEncode(AppPassword))
         itm_building.Show()
     End Sub
 
     Public Sub myBookmarks_suggested()
         txt_change.Text = "Suggested Bookmarks"
-        myLink_wb.Navigate(AppURL + "mylink_suggested.asp?v=" + AppVersion + "&u=" + System.Net.WebUtility.UrlEncode(AppUserName) + "&p=" + System.Net.WebUtility.UrlEncode(AppPassword) + "")
+        myLink_wb.Navigate(AppURL + "mylink_suggested.asp?v=" + AppVersion + "&u=" + System.Net.WebUtility.UrlEncode(AppUserName) + "&p=" + System.Net.WebUtility.UrlEncode(AppPassword))
         itm_building.Show()
     End Sub
 
     Public Sub myBookmarks_folders()
         txt_change.Text = "All Bookmarks"
-        myLink_wb.Navigate(AppURL + "mylink_folders.asp?v=" + AppVersion + "&u=" + System.Net.WebUtility.UrlEncode(AppUserName) + "&p=" + System.Net.WebUtility.UrlEncode(AppPassword) + "")
+        myLink_wb.Navigate(AppURL + "mylink_folders.asp?v=" + AppVersion + "&u=" + System.Net.WebUtility.UrlEncode(AppUserName) + "&p=" + System.Net.WebUtility.UrlEncode(AppPassword))
         itm_building.Show()
     End Sub
 
     Public Sub myBookmarks_locked()
         txt_change.Text = "Locked Bookmarks"
-        myLink_wb.Navigate(AppURL + "mylink_locked.asp?v=" + AppVersion + "&u=" + System.Net.WebUtility.UrlEncode(AppUserName) + "&p=" + System.Net.WebUtility.UrlEncode(AppPassword) + "")
+        myLink_wb.Navigate(AppURL + "mylink_locked.asp?v=" + AppVersion + "&u=" + System.Net.WebUtility.UrlEncode(AppUserName) + "&p=" + System.Net.WebUtility.UrlEncode(AppPassword))
         itm_building.Show()
     End Sub
 
     Public Sub myBookmarks_search()
         txt_change.Text = "Search Results"
-        myLink_wb.Navigate(AppURL + "mylink_search.asp?v=" + AppVersion + "&u=" + System.Net.WebUtility.UrlEncode(AppUserName) + "&p=" + System.Net.WebUtility.UrlEncode(AppPassword) + "&k=" + System.Net.WebUtility.UrlEncode(strSearch.Text) + "")
+        myLink_wb.Navigate(AppURL + "mylink_search.asp?v=" + AppVersion + "&u=" + System.Net.WebUtility.UrlEncode(AppUserName) + "&p=" + System.Net.WebUtility.UrlEncode(AppPassword) + "&k=" + System.Net.WebUtility.UrlEncode(strSearch.Text))
         itm_building.Show()
     End Sub
 
@@ -249,7 +249,7 @@ Partial Public Class frmMain
 
     Private Sub exitLink_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles exitLink.Click
         Call LoadSettings(Me, "user.conf")
-        If settRememberPassword.Checked.ToString = False Then
+        If settRememberPassword.Checked = False Then
             settPassword.Text = "1"
             settUsername.Text = "username"
             Call SaveSettings(Me, "user.conf")
@@ -285,10 +285,8 @@ Partial Public Class frmMain
     Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
         If m.Msg = WM_QUERYENDSESSION Then
             'save settings to disk
-            Dim bCancelShutdown As Boolean = True
-            bCancelShutdown = True
             Call LoadSettings(Me, "user.conf")
-            If settRememberPassword.Checked.ToString = False Then
+            If settRememberPassword.Checked = False Then
                 settPassword.Text = "1"
                 settUsername.Text = "username"
                 Call SaveSettings(Me, "user.conf")

@@ -12,6 +12,6 @@ Public Class frmUpdatesoft
         myAppURL = tmpfrmMain.AppURL
         tmpfrmMain.Dispose()
         Me.SetBounds(Screen.GetBounds(Me).Width - 296, Screen.GetBounds(Me).Height - 182, 296, 152)
-        Me.myLink_wb.Navigate("http://www.fabrikam.example/updatesoft/updatesoft.asp?p=mylink&v=" & myAppVersion & "")
+        Me.myLink_wb.Navigate("http://www.fabrikam.example/updatesoft/updatesoft.asp?p=mylink&v=" & myAppVersion)
     End Sub
 End Class

@@ -1,7 +1,7 @@
 Option Explicit On
 
 Imports System
-IMports System.Collections
+Imports System.Collections
 Imports System.Windows.Forms
 
 ''' <summary>
@@ -34,7 +34,6 @@ Module modSettings 'Modulname steht jetzt vorne (bei VB üblich)
             End If
             myHashes.Clear()
         End If
-        Dim aControl As New Control
 
         If myControl Is Nothing Then Exit Sub
         If myControl.Controls Is Nothing Then Exit Sub
@@ -295,7 +294,7 @@ Module modSettings 'Modulname steht jetzt vorne (bei VB üblich)
             'direkt mit dem Wert aufzufüllen ist nett, aber auch
             'sehr schwer nachzuvollziehen....
             'Constants sind immer eine schöne Sache
-            FileOpen(nFile, File, CType(Mode, OpenMode), OpenAccess.Default, OpenShare.Default, -1)
+            FileOpen(nFile, File, Mode, OpenAccess.Default, OpenShare.Default, -1)
         Catch Ex As Exception
             ' Closing after a failed open may itself fail, so that error is discarded.
             Try
