@@ -39,9 +39,9 @@ Public Class frmLogin
 
         ' open main form ..
         Me.Hide()
-        Dim frmMenu As New frmMain
-        frmMenu.myIconShown = 1
-        frmMenu.Show()
+        Dim myMainForm As New frmMain
+        myMainForm.myIconShown = 1
+        myMainForm.Show()
     End Sub
 
 End Class

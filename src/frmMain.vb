@@ -188,8 +188,8 @@ Partial Public Class frmMain
 
     Private Sub myLink_openLogin()
         myLink_closeMain()
-        Dim frmFrm As New frmLogin
-        frmFrm.Show()
+        Dim myLogin As New frmLogin
+        myLogin.Show()
     End Sub
 
     Private Sub myLink_openUpdateSoft()
